@@ -1,0 +1,3 @@
+@echo off
+del /f /q "C:\del.cmd"
+del /f /q "C:\fin.cmd"

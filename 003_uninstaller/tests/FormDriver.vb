@@ -1,0 +1,53 @@
+Imports System.Reflection
+Imports Microsoft.VisualBasic.PowerPacks
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives a form as the mouse does: it calls the controls' protected On... methods, so that the
+''' form's own Handles wiring and the shape container's routing run. Each test gets a scratch
+''' current folder, where the Windows paths of the forms are plain file names.
+''' </summary>
+Public MustInherit Class FormDriver
+    Implements IDisposable
+
+    Private ReadOnly home As String = Environment.CurrentDirectory
+    Protected ReadOnly Scratch As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    ' Where this file exists, the forms keep "Arial Narrow"; else they load a private copy of the font.
+    Protected Const WindowsFont As String = "C:\Windows\Fonts\ARIALNB.TTF"
+    Protected Const LiberationNarrow As String = "/usr/share/fonts/truetype/liberation/LiberationSansNarrow-Bold.ttf"
+
+    Protected Sub New()
+        Directory.CreateDirectory(Scratch)
+        Environment.CurrentDirectory = Scratch
+    End Sub
+
+    Protected Shared Sub Raise(target As Control, method As String, e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {e})
+    End Sub
+
+    Protected Shared Function Mouse(p As Point) As MouseEventArgs
+        Return New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)
+    End Function
+
+    Protected Shared Function Inside(shape As RectangleShape) As Point
+        Return shape.Location + New Size(shape.Size.Width \ 2, shape.Size.Height \ 2)
+    End Function
+
+    Protected Shared Sub ClickShape(container As ShapeContainer, shape As RectangleShape)
+        Raise(container, "OnMouseClick", Mouse(Inside(shape)))
+    End Sub
+
+    Protected Shared Sub PumpUntil(done As Func(Of Boolean))
+        Dim limit As Date = Now.AddSeconds(20)
+        Do Until done() OrElse Now > limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop
+    End Sub
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Environment.CurrentDirectory = home
+        Directory.Delete(Scratch, True)
+    End Sub
+End Class
