@@ -1,0 +1,73 @@
+Imports LorreRa
+
+Public Class MesgboxTests
+    Inherits FormDriver
+
+    Private ReadOnly dialog As New mesgbox()
+
+    Public Sub New()
+        File.WriteAllText(WindowsFont, "")
+    End Sub
+
+    Public Overrides Sub Dispose()
+        dialog.Dispose()
+        MyBase.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Start_ShowsTheMessageAndButtonsInTheFallbackFont()
+        File.Delete(WindowsFont)
+        File.Copy(LiberationNarrow, "ARIALNB.TTF")
+        dialog.Show()
+        Assert.Equal("GARDAVAN File Encryptor is already installed.", dialog.Label29.Text)
+        Assert.Equal("Reinstall", dialog.Label9.Text)
+        Assert.Equal("Cancel", dialog.Label8.Text)
+        Assert.All({dialog.Label29, dialog.Label9, dialog.Label8}, Sub(l) Assert.Equal("Liberation Sans Narrow", l.Font.Name))
+    End Sub
+
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub Reinstall_ClosesTheDialog(viaLabel As Boolean)
+        dialog.Show()
+        If viaLabel Then Raise(dialog.Label9, "OnClick", EventArgs.Empty) Else ClickShape(dialog.ShapeContainer1, dialog.RectangleShape3)
+        Assert.True(dialog.IsDisposed)
+    End Sub
+
+    <Theory>
+    <InlineData(True, True)>
+    <InlineData(False, False)>
+    Public Sub Cancel_DeletesLinkShellAndExitsTheApplication(viaLabel As Boolean, linkShellThere As Boolean)
+        Dim linkShell As String = Application.StartupPath + "\LinkShell.dll"
+        If linkShellThere Then File.WriteAllText(linkShell, "x")
+        Dim setup As New Form()
+        setup.Show()
+        dialog.Show()
+        If viaLabel Then Raise(dialog.Label8, "OnClick", EventArgs.Empty) Else ClickShape(dialog.ShapeContainer1, dialog.RectangleShape2)
+        Assert.False(File.Exists(linkShell))
+        Assert.True(dialog.IsDisposed)
+        Assert.True(setup.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub DraggingTheBodyMovesAndDims_ButtonsHighlight()
+        dialog.Show()
+        Dim start As Point = dialog.Location
+        Cursor.Position = New Point(300, 300)
+        Raise(dialog.ShapeContainer1, "OnMouseDown", Mouse(New Point(200, 30)))
+        Assert.Equal(0.8, dialog.Opacity)
+        Cursor.Position = New Point(340, 320)
+        Raise(dialog.ShapeContainer1, "OnMouseMove", Mouse(New Point(200, 30)))
+        Assert.Equal(start + New Size(40, 20), dialog.Location)
+        Raise(dialog.ShapeContainer1, "OnMouseUp", Mouse(New Point(200, 30)))
+        Assert.Equal(1.0, dialog.Opacity)
+
+        Raise(dialog.ShapeContainer1, "OnMouseMove", Mouse(Inside(dialog.RectangleShape2)))
+        Assert.Equal(Color.Coral, dialog.RectangleShape2.BackColor)
+        Raise(dialog.Label8, "OnMouseDown", Mouse(Point.Empty))
+        Assert.Equal(Color.HotPink, dialog.Label8.ForeColor)
+        Raise(dialog.Label8, "OnMouseLeave", EventArgs.Empty)
+        Assert.Equal(Color.SeaShell, dialog.RectangleShape2.BackColor)
+        Assert.Equal(Color.SeaShell, dialog.Label8.BackColor)
+    End Sub
+End Class
