@@ -52,15 +52,7 @@ Public Class MesgboxTests
     <Fact>
     Public Sub DraggingTheBodyMovesAndDims_ButtonsHighlight()
         dialog.Show()
-        Dim start As Point = dialog.Location
-        Cursor.Position = New Point(300, 300)
-        Raise(dialog.ShapeContainer1, "OnMouseDown", Mouse(New Point(200, 30)))
-        Assert.Equal(0.8, dialog.Opacity)
-        Cursor.Position = New Point(340, 320)
-        Raise(dialog.ShapeContainer1, "OnMouseMove", Mouse(New Point(200, 30)))
-        Assert.Equal(start + New Size(40, 20), dialog.Location)
-        Raise(dialog.ShapeContainer1, "OnMouseUp", Mouse(New Point(200, 30)))
-        Assert.Equal(1.0, dialog.Opacity)
+        AssertDraggingMovesAndDims(dialog, dialog.ShapeContainer1, New Point(200, 30))
 
         Raise(dialog.ShapeContainer1, "OnMouseMove", Mouse(Inside(dialog.RectangleShape2)))
         Assert.Equal(Color.Coral, dialog.RectangleShape2.BackColor)

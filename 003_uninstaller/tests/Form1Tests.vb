@@ -94,15 +94,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub DraggingTheBodyMovesAndDims_HoverTurnsAButtonCoral()
         form.Show()
-        Dim start As Point = form.Location
-        Cursor.Position = New Point(300, 300)
-        Raise(form.ShapeContainer1, "OnMouseDown", Mouse(New Point(250, 150)))
-        Assert.Equal(0.8, form.Opacity)
-        Cursor.Position = New Point(340, 320)
-        Raise(form.ShapeContainer1, "OnMouseMove", Mouse(New Point(250, 150)))
-        Assert.Equal(start + New Size(40, 20), form.Location)
-        Raise(form.ShapeContainer1, "OnMouseUp", Mouse(New Point(250, 150)))
-        Assert.Equal(1.0, form.Opacity)
+        AssertDraggingMovesAndDims(form, form.ShapeContainer1, New Point(250, 150))
 
         Raise(form.ShapeContainer1, "OnMouseMove", Mouse(Inside(form.RectangleShape2)))
         Assert.Equal(Color.Coral, form.RectangleShape2.BackColor)

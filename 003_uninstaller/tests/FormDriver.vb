@@ -38,6 +38,20 @@ Public MustInherit Class FormDriver
         Raise(container, "OnMouseClick", Mouse(Inside(shape)))
     End Sub
 
+    ' Presses the form's body at p, moves the cursor by (40, 20) and lets go: the form follows the
+    ' cursor and is dimmed to 0.8 while held.
+    Protected Shared Sub AssertDraggingMovesAndDims(form As Form, container As ShapeContainer, p As Point)
+        Dim start As Point = form.Location
+        Cursor.Position = New Point(300, 300)
+        Raise(container, "OnMouseDown", Mouse(p))
+        Assert.Equal(0.8, form.Opacity)
+        Cursor.Position = New Point(340, 320)
+        Raise(container, "OnMouseMove", Mouse(p))
+        Assert.Equal(start + New Size(40, 20), form.Location)
+        Raise(container, "OnMouseUp", Mouse(p))
+        Assert.Equal(1.0, form.Opacity)
+    End Sub
+
     Protected Shared Sub PumpUntil(done As Func(Of Boolean))
         Dim limit As Date = Now.AddSeconds(20)
         Do Until done() OrElse Now > limit
