@@ -78,7 +78,6 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub DeleteFilesFromFolder_EmptiesTheTreeButKeepsItsFolders()
-        form.Show()
         Directory.CreateDirectory(Path.Combine(Scratch, "inst", "sub", "deeper"))
         File.WriteAllText(Path.Combine(Scratch, "inst", "a.txt"), "x")
         File.WriteAllText(Path.Combine(Scratch, "inst", "sub", "b.txt"), "x")
