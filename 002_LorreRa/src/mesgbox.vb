@@ -32,14 +32,14 @@ Public Class mesgbox
     End Sub
 
     Private Sub mesgbox_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The fallback loads ARIALNB.TTF by a relative path, so the file has to sit in the current
-        ' working directory, or AddFontFile fails.
+        ' The fallback loads the ARIALNB.TTF that ships beside the executable, whatever the
+        ' working directory is.
         If File.Exists("C:\Windows\Fonts\ARIALNB.TTF") Then
 
         Else
             Dim pri As System.Drawing.Text.PrivateFontCollection = _
 New System.Drawing.Text.PrivateFontCollection
-            pri.AddFontFile("ARIALNB.TTF")
+            pri.AddFontFile(Path.Combine(Application.StartupPath, "ARIALNB.TTF"))
             Label29.Font = New Font(pri.Families(0), 12, FontStyle.Bold)
             Label9.Font = New Font(pri.Families(0), 12, FontStyle.Bold)
             Label8.Font = New Font(pri.Families(0), 12, FontStyle.Bold)

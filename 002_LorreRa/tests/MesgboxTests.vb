@@ -17,8 +17,13 @@ Public Class MesgboxTests
     <Fact>
     Public Sub Start_ShowsTheMessageAndButtonsInTheFallbackFont()
         File.Delete(WindowsFont)
-        File.Copy(LiberationNarrow, "ARIALNB.TTF")
-        dialog.Show()
+        Dim shipped As String = Path.Combine(Application.StartupPath, "ARIALNB.TTF")
+        File.Copy(LiberationNarrow, shipped, True)
+        Try
+            dialog.Show()
+        Finally
+            File.Delete(shipped)
+        End Try
         Assert.Equal("GARDAVAN File Encryptor is already installed.", dialog.Label29.Text)
         Assert.Equal("Reinstall", dialog.Label9.Text)
         Assert.Equal("Cancel", dialog.Label8.Text)

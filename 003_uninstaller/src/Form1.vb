@@ -48,10 +48,10 @@ Public Class Form1
 
         Else
 
-            ' The font path is relative to the current working directory. AddFontFile throws if
-            ' the file is not there.
+            ' The font ships in the fonts folder beside the executable, whatever the working
+            ' directory is. AddFontFile throws if the file is not there.
             Dim pfc As New System.Drawing.Text.PrivateFontCollection
-            pfc.AddFontFile("fonts\ARIALNB.TTF")
+            pfc.AddFontFile(Path.Combine(Application.StartupPath, "fonts\ARIALNB.TTF"))
             Label1.Font = New Font(pfc.Families(0), 12, FontStyle.Bold)
             Label2.Font = New Font(pfc.Families(0), 12, FontStyle.Bold)
             Label8.Font = New Font(pfc.Families(0), 12, FontStyle.Bold)
