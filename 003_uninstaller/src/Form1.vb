@@ -11,6 +11,8 @@ Public Class Form1
     Dim mousex As Integer
     Dim mousey As Integer
     Dim strUninstallStrings() As String
+    Dim delWritten As Boolean
+    Dim finWritten As Boolean
 
     Private Sub RectangleShape1_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles RectangleShape1.MouseDown
         drag = True
@@ -161,9 +163,9 @@ Public Class Form1
     Private Sub Label8_Click(sender As System.Object, e As System.EventArgs) Handles Label8.Click
         If Label8.Text = "Close" Then
             Try
-                ' fin.cmd only exists here if the uninstall was started, since it is written when
-                ' the timer starts.
-                Shell("C:\fin.cmd", AppWinStyle.Hide)
+                ' fin.cmd is run only if this program wrote it when the timer started; a file
+                ' that could not be overwritten is someone else's.
+                If finWritten Then Shell("C:\fin.cmd", AppWinStyle.Hide)
             Catch ex As Exception
 
             End Try
@@ -186,11 +188,13 @@ Public Class Form1
             Try
                 ' WriteAllBytes replaces any existing file at this path.
                 File.WriteAllBytes("C:\del.cmd", My.Resources.del)
+                delWritten = True
             Catch ex As Exception
 
             End Try
             Try
                 File.WriteAllBytes("C:\fin.cmd", My.Resources.fin)
+                finWritten = True
             Catch ex As Exception
 
             End Try
@@ -388,7 +392,7 @@ Public Class Form1
         ' Reached only once, because the timer is stopped in this same tick.
         If ProgressBar1.Value >= 100 Then
             Try
-                Shell("C:\del.cmd", AppWinStyle.Hide)
+                If delWritten Then Shell("C:\del.cmd", AppWinStyle.Hide)
             Catch ex As Exception
 
             End Try
@@ -416,7 +420,7 @@ Public Class Form1
     Private Sub RectangleShape2_Click(sender As System.Object, e As System.EventArgs) Handles RectangleShape2.Click
         If Label8.Text = "Close" Then
             Try
-                Shell("C:\fin.cmd", AppWinStyle.Hide)
+                If finWritten Then Shell("C:\fin.cmd", AppWinStyle.Hide)
             Catch ex As Exception
 
             End Try
@@ -433,11 +437,13 @@ Public Class Form1
 
             Try
                 File.WriteAllBytes("C:\del.cmd", My.Resources.del)
+                delWritten = True
             Catch ex As Exception
 
             End Try
             Try
                 File.WriteAllBytes("C:\fin.cmd", My.Resources.fin)
+                finWritten = True
             Catch ex As Exception
 
             End Try

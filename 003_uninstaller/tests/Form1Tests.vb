@@ -73,6 +73,30 @@ Public Class Form1Tests
         End Try
     End Sub
 
+    ' Where another program holds C:\del.cmd and C:\fin.cmd open, the uninstaller cannot write
+    ' them and must run neither. Mono starts "C:\del.cmd" only where a file of that name is
+    ' executable, and then runs the path C:/del.cmd, so scripts that leave a mark stand there.
+    <Fact>
+    Public Sub Uninstall_RunsNoScriptItCouldNotWrite()
+        form.Show()
+        Directory.CreateDirectory("C:")
+        For Each script As String In {"del", "fin"}
+            File.WriteAllText("C:/" & script & ".cmd", "#!/bin/sh" & vbLf & "touch '" & Path.Combine(Scratch, script & ".ran") & "'" & vbLf)
+            File.WriteAllText("C:\" & script & ".cmd", "")
+            Process.Start("chmod", "+x C:/" & script & ".cmd 'C:\" & script & ".cmd'").WaitForExit()
+        Next
+        Using heldDel As New FileStream("C:\del.cmd", FileMode.Open, FileAccess.Read, FileShare.Read),
+              heldFin As New FileStream("C:\fin.cmd", FileMode.Open, FileAccess.Read, FileShare.Read)
+            form.Timer1.Interval = 10
+            Raise(form.Label8, "OnClick", EventArgs.Empty)
+            PumpUntil(Function() form.ProgressBar1.Value >= 100)
+            Raise(form.Label8, "OnClick", EventArgs.Empty)
+        End Using
+        Threading.Thread.Sleep(1000)
+        Assert.False(File.Exists("del.ran"))
+        Assert.False(File.Exists("fin.ran"))
+    End Sub
+
     <Theory>
     <InlineData(True)>
     <InlineData(False)>
