@@ -275,21 +275,23 @@ Public Class Form1
         ' delete that fails on one tick is tried again on the next.
         If ProgressBar1.Value >= 20 Then
 
-            ' One Try covers all nine deletes. The first one that throws skips the rest for this
-            ' tick.
-            Try
-                File.Delete("C:\TOS File Encryptor\120.ico")
-                File.Delete("C:\TOS File Encryptor\AlphaBlendTextBox.dll")
-                File.Delete("C:\TOS File Encryptor\File Locker Lib.dll")
-                File.Delete("C:\TOS File Encryptor\Report Bugs.exe")
-                File.Delete("C:\TOS File Encryptor\TOS File Encryptor Setup.inf")
-                File.Delete("C:\TOS File Encryptor\TOS File Encryptor.exe")
-                File.Delete("C:\TOS File Encryptor\Updater.exe")
-                File.Delete("C:\TOS File Encryptor\Version.xml")
-                File.Delete("C:\TOS File Encryptor\Fonts\GOTHIC.TTF")
-            Catch ex As Exception
+            ' Each delete has its own Try, so a file that stays locked does not skip the rest.
+            For Each installFile As String In {
+                "C:\TOS File Encryptor\120.ico",
+                "C:\TOS File Encryptor\AlphaBlendTextBox.dll",
+                "C:\TOS File Encryptor\File Locker Lib.dll",
+                "C:\TOS File Encryptor\Report Bugs.exe",
+                "C:\TOS File Encryptor\TOS File Encryptor Setup.inf",
+                "C:\TOS File Encryptor\TOS File Encryptor.exe",
+                "C:\TOS File Encryptor\Updater.exe",
+                "C:\TOS File Encryptor\Version.xml",
+                "C:\TOS File Encryptor\Fonts\GOTHIC.TTF"}
+                Try
+                    File.Delete(installFile)
+                Catch ex As Exception
 
-            End Try
+                End Try
+            Next
             Try
                 ' Checks the all-users desktop here and the current user's desktop below.
                 If File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.CommonDesktopDirectory) & "\TOS File Encryptor.lnk") Then
