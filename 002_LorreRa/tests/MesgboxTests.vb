@@ -16,14 +16,7 @@ Public Class MesgboxTests
 
     <Fact>
     Public Sub Start_ShowsTheMessageAndButtonsInTheFallbackFont()
-        File.Delete(WindowsFont)
-        Dim shipped As String = Path.Combine(Application.StartupPath, "ARIALNB.TTF")
-        File.Copy(LiberationNarrow, shipped, True)
-        Try
-            dialog.Show()
-        Finally
-            File.Delete(shipped)
-        End Try
+        ShowWithShippedFont(dialog, "ARIALNB.TTF")
         Assert.Equal("GARDAVAN File Encryptor is already installed.", dialog.Label29.Text)
         Assert.Equal("Reinstall", dialog.Label9.Text)
         Assert.Equal("Cancel", dialog.Label8.Text)

@@ -21,17 +21,9 @@ Public Class Form1Tests
         MyBase.Dispose()
     End Sub
 
-    ' The current folder is the scratch folder; the fallback font ships beside the executable.
     <Fact>
     Public Sub Start_ShowsTheConfirmationInTheFallbackFont()
-        File.Delete(WindowsFont)
-        Dim shipped As String = Path.Combine(Application.StartupPath, "fonts\ARIALNB.TTF")
-        File.Copy(LiberationNarrow, shipped, True)
-        Try
-            form.Show()
-        Finally
-            File.Delete(shipped)
-        End Try
+        ShowWithShippedFont(form, "fonts\ARIALNB.TTF")
         Assert.Equal("Arey you sure you want to uninstall TOS File Encryptor?", form.Label2.Text)
         Assert.False(form.Panel1.Visible)
         Assert.Equal("Uninstall", form.Label8.Text)

@@ -15,7 +15,7 @@ Public MustInherit Class FormDriver
     Protected ReadOnly Scratch As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     ' Where this file exists, the forms keep "Arial Narrow"; else they load a private copy of the font.
     Protected Const WindowsFont As String = "C:\Windows\Fonts\ARIALNB.TTF"
-    Protected Const LiberationNarrow As String = "/usr/share/fonts/truetype/liberation/LiberationSansNarrow-Bold.ttf"
+    Private Const LiberationNarrow As String = "/usr/share/fonts/truetype/liberation/LiberationSansNarrow-Bold.ttf"
 
     Protected Sub New()
         Directory.CreateDirectory(Scratch)
@@ -50,6 +50,19 @@ Public MustInherit Class FormDriver
         Assert.Equal(start + New Size(40, 20), form.Location)
         Raise(container, "OnMouseUp", Mouse(p))
         Assert.Equal(1.0, form.Opacity)
+    End Sub
+
+    ' Shows the form without the Windows font file, with Liberation Sans Narrow shipped beside the
+    ' executable under fontFile; the current folder stays the scratch folder.
+    Protected Shared Sub ShowWithShippedFont(form As Form, fontFile As String)
+        File.Delete(WindowsFont)
+        Dim shipped As String = Path.Combine(Application.StartupPath, fontFile)
+        File.Copy(LiberationNarrow, shipped, True)
+        Try
+            form.Show()
+        Finally
+            File.Delete(shipped)
+        End Try
     End Sub
 
     Protected Shared Sub PumpUntil(done As Func(Of Boolean))
