@@ -221,9 +221,9 @@ Public Class Form1
 
             ' ProcessName has no ".exe" and the match is exact. Each name has its own Try, so a
             ' failure on one does not skip the others.
-            For Each etap As Process In Process.GetProcesses
-                If etap.ProcessName = "File Encryptor" Then
-                    etap.Kill()
+            For Each proc As Process In Process.GetProcesses
+                If proc.ProcessName = "File Encryptor" Then
+                    proc.Kill()
                 End If
             Next
         Catch ex As Exception
@@ -232,9 +232,9 @@ Public Class Form1
 
         Try
 
-            For Each etap As Process In Process.GetProcesses
-                If etap.ProcessName = "Report Bugs" Then
-                    etap.Kill()
+            For Each proc As Process In Process.GetProcesses
+                If proc.ProcessName = "Report Bugs" Then
+                    proc.Kill()
                 End If
             Next
 
@@ -242,18 +242,18 @@ Public Class Form1
 
         End Try
         Try
-            For Each etap As Process In Process.GetProcesses
-                If etap.ProcessName = "Updater" Then
-                    etap.Kill()
+            For Each proc As Process In Process.GetProcesses
+                If proc.ProcessName = "Updater" Then
+                    proc.Kill()
                 End If
             Next
         Catch ex As Exception
 
         End Try
         Try
-            For Each etap As Process In Process.GetProcesses
-                If etap.ProcessName = "TOS File Encryptor" Then
-                    etap.Kill()
+            For Each proc As Process In Process.GetProcesses
+                If proc.ProcessName = "TOS File Encryptor" Then
+                    proc.Kill()
                 End If
             Next
         Catch ex As Exception
