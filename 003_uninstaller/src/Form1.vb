@@ -392,7 +392,7 @@ Public Class Form1
 
 
         ' Reached only once, because the timer is stopped in this same tick.
-        If ProgressBar1.Value >= 100 Then
+        If ProgressBar1.Value >= ProgressBar1.Maximum Then
             Try
                 If delWritten Then Shell("C:\del.cmd", AppWinStyle.Hide)
             Catch ex As Exception
